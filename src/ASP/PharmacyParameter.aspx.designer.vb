@@ -9,6 +9,7 @@ Imports System.Web.UI.WebControls
 Namespace ASP
     Public Class pharmacy_pharmacyparameter_aspx
         Inherits Global.Pharmacy_PharmacyParameter
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
 
