@@ -12,14 +12,17 @@ install() {
         libmono-system-web-extensions4.0-cil mono-mcs mono-fastcgi-server4 nginx-light
 }
 
-# PostgreSQL running, with the billing role and database, and db/schema.sql loaded anew.
+# PostgreSQL running, with the billing role and database; db/schema.sql is loaded where its tables are missing.
 database() {
     service postgresql start
     runuser -u postgres -- psql -q -v ON_ERROR_STOP=1 <<'EOF'
 SELECT 'CREATE ROLE billing LOGIN PASSWORD ''billing''' WHERE NOT EXISTS (SELECT FROM pg_roles WHERE rolname = 'billing') \gexec
 SELECT 'CREATE DATABASE billing OWNER billing' WHERE NOT EXISTS (SELECT FROM pg_database WHERE datname = 'billing') \gexec
 EOF
-    PGPASSWORD=billing psql -h 127.0.0.1 -U billing -d billing -q -v ON_ERROR_STOP=1 -c 'SET client_min_messages = warning' -f db/schema.sql
+    export PGPASSWORD=billing
+    if [ "$(psql -h 127.0.0.1 -U billing -d billing -tAc "SELECT to_regclass('pharmacy_param') IS NULL")" = t ]; then
+        psql -h 127.0.0.1 -U billing -d billing -q -v ON_ERROR_STOP=1 -c 'SET client_min_messages = warning' -f db/schema.sql
+    fi
 }
 
 start() {
