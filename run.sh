@@ -42,9 +42,16 @@ start() {
 }
 
 stop() {
-    [ -f .run/nginx.pid ] && nginx -p "$PWD" -c "$PWD/site/nginx.conf" -s quit || true
-    [ -f .run/fastcgi.pid ] && kill -- -"$(cat .run/fastcgi.pid)" 2>/dev/null || true
-    rm -f .run/nginx.pid .run/fastcgi.pid
+    [ -f .run/nginx.pid ] && { nginx -p "$PWD" -c "$PWD/site/nginx.conf" -s quit || rm -f .run/nginx.pid; }
+    local group
+    group=$(cat .run/fastcgi.pid 2>/dev/null || true)
+    [ -n "$group" ] && kill -- -"$group" 2>/dev/null || true
+    rm -f .run/fastcgi.pid
+    # Until both have exited and freed their ports.
+    for _ in $(seq 50); do
+        [ ! -f .run/nginx.pid ] && { [ -z "$group" ] || ! kill -0 -- -"$group" 2>/dev/null; } && break
+        sleep 0.2
+    done
 }
 
 test() {
