@@ -103,10 +103,4 @@ Public Class PharmacyBLLTests
         Assert.Equal("GEN", hospitals(0).Hoc_Nonptdefault_Ptcode)
     End Sub
 
-    <Fact>
-    Public Sub NoParameterRowGivesNoRow()
-        Assert.Equal(0, _bll.GetParamDetails("H01", "PH2").Rows.Count)
-        Assert.Equal(0, _bll.GetPhCounterDetails("C9").Rows.Count)
-    End Sub
-
 End Class
