@@ -26,9 +26,12 @@ Public Class PharmacyBLLTests
         For Each dto As Object In Dtos()
             For Each prop In dto.GetType().GetProperties()
                 index += 1
-                If prop.GetValue(dto, Nothing) IsNot Nothing OrElse prop.Name = "HospitalDecimal" Then Continue For
-                If prop.PropertyType Is GetType(String) Then prop.SetValue(dto, Chr(65 + index Mod 26).ToString(), Nothing)
-                If prop.PropertyType Is GetType(Decimal) Then prop.SetValue(dto, CDec(Val(index & ".0")), Nothing)
+                If prop.PropertyType Is GetType(String) AndAlso prop.GetValue(dto, Nothing) Is Nothing Then
+                    prop.SetValue(dto, Chr(65 + index Mod 26).ToString(), Nothing)
+                ElseIf prop.PropertyType Is GetType(Decimal) AndAlso prop.Name <> "HospitalDecimal" Then
+                    ' As the page makes it, from the text of a box.
+                    prop.SetValue(dto, CDec(Val(CStr(index))), Nothing)
+                End If
             Next
         Next
         _pharm.Phc_Listinindent = "S"
