@@ -1,7 +1,6 @@
 Imports System.IO
-Imports Npgsql
 Imports Xunit
-Imports Cylaza.Mediware.CAS.Core
+Imports Cylaza.Mediware.CAS.SqlDataLayer
 
 ' The tests share one database, so they run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -17,17 +16,11 @@ Public Module Database
     End Sub
 
     Public Sub Execute(ByVal sql As String)
-        Using connection As New NpgsqlConnection(New AppSettings().ConnectionString), command As New NpgsqlCommand(sql, connection)
-            connection.Open()
-            command.ExecuteNonQuery()
-        End Using
+        Call New SqlHelper().GetDataTable(sql)
     End Sub
 
     Public Function Scalar(ByVal sql As String) As String
-        Using connection As New NpgsqlConnection(New AppSettings().ConnectionString), command As New NpgsqlCommand(sql, connection)
-            connection.Open()
-            Return command.ExecuteScalar().ToString()
-        End Using
+        Return New SqlHelper().GetDataTable(sql).Rows(0)(0).ToString()
     End Function
 
 End Module
