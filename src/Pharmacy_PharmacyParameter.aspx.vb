@@ -304,7 +304,7 @@ Public Class Pharmacy_PharmacyParameter
             editParamDto.Phc_List_Reordlvlitem = IIf(chkPhc_List_Reordlvlitem.Checked = True, "Y", "N")
             editParamDto.Psc_Print = IIf(chkPsc_Print.Checked = True, "Y", "N")
             editParamDto.Phc_Sep_Cashcollection = IIf(chkPhc_Sep_Cashcollection.Checked = True, "Y", "N")
-            ' This is loaded from phc_insseparatebillprint, and only when a counter row exists.
+            ' This is loaded from phc_insseparatebillprint.
             editParamDto.InsPrintneeded = IIf(chkInsPrint.Checked = True, "Y", "N")
             ' This is loaded from PHC_BLOCKCREDITNONREGPAT.
             editParamDto.CreditBillForRegPat = IIf(ChkBlockcrbillnonregpat.Checked = True, "Y", "N")
@@ -614,11 +614,10 @@ Public Class Pharmacy_PharmacyParameter
                     txtPcn_Forward.Value = IIf(Val(txtPcn_Forward.Value) = 0, "", txtPcn_Forward.Value)
                     txtPcn_Backward.Value = IIf(IsDBNull(dtPhoCntr.Rows(0).Item("Pcn_Backward").ToString()), "", dtPhoCntr.Rows(0).Item("Pcn_Backward").ToString())
                     txtPcn_Backward.Value = IIf(Val(txtPcn_Backward.Value) = 0, "", txtPcn_Backward.Value)
-                    ' This is read from the parameter row but set only when the counter row
-                    ' exists. With no counter row, the box keeps its markup state, and
-                    ' btnSave_Click saves that state.
-                    chkInsPrint.Checked = IIf(IIf(IsDBNull(_dtItems.Rows(0).Item("phc_insseparatebillprint").ToString()), "", _dtItems.Rows(0).Item("phc_insseparatebillprint").ToString()) = "Y", True, False)
                 End If
+                ' This is read from the parameter row, so it is set whether or not the counter
+                ' row exists.
+                chkInsPrint.Checked = IIf(IIf(IsDBNull(_dtItems.Rows(0).Item("phc_insseparatebillprint").ToString()), "", _dtItems.Rows(0).Item("phc_insseparatebillprint").ToString()) = "Y", True, False)
                 chkQmanagtoken.Checked = IIf(IIf(IsDBNull(_dtItems.Rows(0).Item("Phc_Qmanagtoken").ToString()), "", _dtItems.Rows(0).Item("Phc_Qmanagtoken").ToString()) = "Y", True, False)
 
                 ' This is read from the parameter row, not the counter row, even though the name
@@ -642,6 +641,11 @@ Public Class Pharmacy_PharmacyParameter
         Catch ex As Exception
             Dim objGenFun As New GenFunction
             objGenFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
+            ' The controls after the one that failed keep their markup values, so the user is
+            ' told, and the save is blocked so that those values are not written over the stored
+            ' settings.
+            btnSave.Enabled = False
+            _genfun.RunScript(Me, "ShowError('Error','Parameter cannot be loaded');", False)
         End Try
     End Sub
     ''' <summary>

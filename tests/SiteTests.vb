@@ -53,6 +53,16 @@ Public Class SiteTests
     End Sub
 
     <Fact>
+    Public Sub OpenWithAColumnMissingShowsAnErrorAndBlocksTheSave()
+        Database.Execute("ALTER TABLE pharmacy DROP COLUMN phc_add4")
+
+        _browser.Open()
+
+        Assert.Contains("ShowError('Error','Parameter cannot be loaded');", _browser.Html)
+        Assert.Matches("<input [^>]*name=""btnSave""[^>]*disabled=""disabled""", _browser.Html)
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesEveryTableAndShowsOnTheNextOpen()
         _browser.Open()
         _browser.Check("chkPhc_Passreq", True)
@@ -65,11 +75,12 @@ Public Class SiteTests
         _browser.Fields("txtphRoom") = "Room 7"
         _browser.Fields("txtOun_Strereqdays") = "9"
         _browser.Fields("txtPcn_Cash") = "1750"
+        _browser.Fields("ddlPrescription_Port") = "usb002"
 
         _browser.Post("btnSave")
 
         Assert.Contains("ShowError('Info','Parameter saved successfully');", _browser.Html)
-        Assert.Equal("Y|2026-08-15", Database.Scalar("SELECT phc_passreq || '|' || phd_cutoffdt FROM pharmacy_param"))
+        Assert.Equal("Y|2026-08-15|usb002", Database.Scalar("SELECT phc_passreq || '|' || phd_cutoffdt || '|' || prescription_port FROM pharmacy_param"))
         Assert.Equal("Y|29AAACR5055K1Z7", Database.Scalar("SELECT mhc_phtaxcalcinpatientmode || '|' || mhc_gstin FROM multihospital"))
         Assert.Equal("Y|STF", Database.Scalar("SELECT hoc_webemr || '|' || hoc_nonptdefault_ptcode FROM hospital"))
         Assert.Equal("N|Room 7", Database.Scalar("SELECT phc_listinindent || '|' || phc_add4 FROM pharmacy"))
@@ -86,6 +97,7 @@ Public Class SiteTests
         Assert.False(again.Checked("chkPhc_Listinindent"))
         Assert.Equal("Room 7", again.Fields("txtphRoom"))
         Assert.Equal("1750", again.Fields("txtPcn_Cash"))
+        Assert.Equal("usb002", again.Fields("ddlPrescription_Port"))
     End Sub
 
     <Fact>

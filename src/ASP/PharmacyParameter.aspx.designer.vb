@@ -588,7 +588,7 @@ Namespace ASP
         Private Function __BuildControl__control24() As ListItem
             Dim __ctrl As ListItem = New ListItem()
             __ctrl.Text = "USB2"
-            __ctrl.Value = "ucb002"
+            __ctrl.Value = "usb002"
             Return __ctrl
         End Function
 

@@ -229,7 +229,7 @@
                                     <asp:ListItem Text="COM2" Value="com2"></asp:ListItem>
                                     <asp:ListItem Text="COM3" Value="com3"></asp:ListItem>
                                     <asp:ListItem Text="USB1" Value="usb001"></asp:ListItem>
-                                    <asp:ListItem Text="USB2" Value="ucb002"></asp:ListItem>
+                                    <asp:ListItem Text="USB2" Value="usb002"></asp:ListItem>
                                     <asp:ListItem Text="USB3" Value="usb003"></asp:ListItem>
                                 </asp:DropDownList>
                             </td>
