@@ -166,8 +166,7 @@ Public Class Pharmacy_PharmacyParameter
             ' Controls are filled only on the first request. On postbacks they keep the posted
             ' values, so Save reads what the user entered.
             If IsPostBack = False Then
-                Dim dto As New HospitalDto
-                Dim dtoItem As New HospitalDto
+                Dim dtoItem As HospitalDto
                 Dim bllItem As New HospitalBLL
                 Dim cri As New Criteria
                 ' An empty Criteria is passed, and only the first hospital returned is used. If
@@ -187,8 +186,7 @@ Public Class Pharmacy_PharmacyParameter
             End If
 
         Catch ex As Exception
-            Dim objGenFun As New GenFunction
-            objGenFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
+            _genfun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
     End Sub
 
@@ -408,8 +406,7 @@ Public Class Pharmacy_PharmacyParameter
 
 
         Catch ex As Exception
-            Dim objGenFun As New GenFunction
-            objGenFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
+            _genfun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
     End Sub
     ''' <summary>
@@ -425,7 +422,6 @@ Public Class Pharmacy_PharmacyParameter
             ' reassigned. BindAllDropDowns sets it, so that method has to run first and succeed.
             ' Clearing it does not empty ddlHoc_Nonptdefault_Ptcode, because DataBind has already
             ' copied the rows into list items.
-            _dtItems.Clear()
             _dtItems.Clear()
             _dtItems = _pharmacyBll.GetParamDetails(hocode, ouCode)
             ' The counter row is read before the row check but used only when the parameter row
@@ -639,8 +635,7 @@ Public Class Pharmacy_PharmacyParameter
             End If
 
         Catch ex As Exception
-            Dim objGenFun As New GenFunction
-            objGenFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
+            _genfun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             ' The controls after the one that failed keep their markup values, so the user is
             ' told, and the save is blocked so that those values are not written over the stored
             ' settings.
